@@ -2,8 +2,6 @@
 Partial Class TemplateMassCalc1
     Inherits System.Windows.Forms.Form
 
-    Private Const conProtonMass As Double = 1.007276452191
-
     <System.Diagnostics.DebuggerNonUserCode()> _
     Public Sub New()
         InitializeComponent()
