@@ -15,6 +15,15 @@ Friend Module FormDriver
     End Function
 
     ''' <summary>
+    ''' Types the sequence, clicks --Find Mass-- and returns the mass shown.
+    ''' </summary>
+    Function FindMass(form As MivaLia._3.TemplateMassCalc1, sequence As String) As String
+        form.txbSequence.Text = sequence
+        form.btnFindMass.PerformClick()
+        Return form.txbMass.Text.Trim()
+    End Function
+
+    ''' <summary>
     ''' Runs the action and returns "caption: text" of each message box it showed, closing each.
     ''' </summary>
     Function Messages(action As Action) As List(Of String)

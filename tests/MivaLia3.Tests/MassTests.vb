@@ -1,15 +1,7 @@
-Imports MivaLia._3
-
 ''' <summary>
 ''' --Find Mass-- and Formula, run through the main window as a person would.
 ''' </summary>
 Public Class MassTests
-
-    Private Shared Function FindMass(form As TemplateMassCalc1, sequence As String) As String
-        form.txbSequence.Text = sequence
-        form.btnFindMass.PerformClick()
-        Return form.txbMass.Text.Trim()
-    End Function
 
     <Fact>
     Sub MassAndChargeStatesInEachMassMode()

@@ -54,8 +54,7 @@ Public Class MenuAndOptionTests
     Sub ChangedInputClearsTheResults()
         Using form = OpenForm()
             form.RdbMonoisotopicMass.Checked = True
-            form.txbSequence.Text = "GG"
-            form.btnFindMass.PerformClick()
+            FindMass(form, "GG")
             Assert.NotEqual("", form.txbIons.Text)
             form.txbSequence.Text = "GGA"
             Assert.Equal("", form.txbMass.Text)
