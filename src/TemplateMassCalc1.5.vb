@@ -144,7 +144,7 @@ Partial Public Class TemplateMassCalc1
 
 
                 clas4 = GetMass(strInter1)
-                clas4.Mass = clas4.Mass - (dblAc - dblAcetyl)
+                clas4.Mass = clas4.Mass - (dblAc + dblAcetyl)
 
                 '4 lines of output y
                 dblMhy = (clas4.Mass + conProtonMass) / 1
@@ -154,7 +154,7 @@ Partial Public Class TemplateMassCalc1
             End If
 
             'adjust residue group mass for m3 lysine/arginine when checkbox chbRandK is checked. Otherwise, no adjustment to molecular mass
-            If strInterChar = "K" Or strInterChar = "R" And Me.ckbN15.Checked = False Then
+            If (strInterChar = "K" Or strInterChar = "R") And Me.ckbN15.Checked = False Then
                 If Me.chbRandK.Checked = False Then
                     dblElemN = 1 * 14.0030740052#
                 Else
@@ -183,7 +183,7 @@ Partial Public Class TemplateMassCalc1
             End If
 
             'adjust residue group mass for m3 lysine/arginine when checkbox chbRandK is checked. Otherwise, no adjustment to molecular mass
-            If strInter2 = "K" Or strInter2 = "R" And Me.ckbN15.Checked = False Then
+            If (strInter2 = "K" Or strInter2 = "R") And Me.ckbN15.Checked = False Then
                 If Me.chbRandK.Checked = False Then
                     dblElemN = 1 * 14.0030740052#
                 Else
@@ -510,6 +510,7 @@ Partial Public Class TemplateMassCalc1
 
 
     Private Sub rdbC12diethyl_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rdbC12diethyl.CheckedChanged
+        Call Me.ClearOutputText()
 
     End Sub
 
@@ -525,6 +526,7 @@ Partial Public Class TemplateMassCalc1
             Me.rdbC12diethyl.Enabled = False
             Me.rdbC13diethyl.Enabled = False
         End If
+        Call Me.ClearOutputText()
 
     End Sub
 

@@ -47,6 +47,30 @@ Public Class MassTests
         End Using
     End Sub
 
+    <Fact>
+    Sub ProductIonsFollowTheNTerminalAndN15Options()
+        Using form = OpenForm()
+            form.RdbMonoisotopicMass.Checked = True
+            ' Acetyl and diethyl both stay off the y series: y1 of GG is plain glycine.
+            form.Chb_Acetylation.Checked = True
+            form.chkbxNtermEthyl.Checked = True
+            FindMass(form, "GG")
+            Dim rows = form.txbIons.Text.Split({vbCrLf}, StringSplitOptions.RemoveEmptyEntries)
+            Assert.Equal("76.0393", rows(2).Split(CChar(vbTab))(7).Trim())
+
+            ' With 15N, the N that the c ion gains and the z ion loses at K is 15N too.
+            form.Chb_Acetylation.Checked = False
+            form.chkbxNtermEthyl.Checked = False
+            form.ckbN15.Checked = True
+            FindMass(form, "GGKG")
+            rows = form.txbIons.Text.Split({vbCrLf}, StringSplitOptions.RemoveEmptyEntries)
+            Assert.Equal("135.0679", rows(2).Split(CChar(vbTab))(4).Trim())
+            Dim row3 = rows(3).Split(CChar(vbTab))
+            Assert.Equal("189.1023", row3(10).Trim())
+            Assert.Equal("190.1096", row3(11).Trim())
+        End Using
+    End Sub
+
     <Theory>
     <InlineData("N15", "GG", "134.0476")>
     <InlineData("heavyRK", "GKG", "268.1627")>
