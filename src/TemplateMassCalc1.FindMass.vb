@@ -5,7 +5,7 @@ Partial Public Class TemplateMassCalc1
     ''' Average mass is the default, so product ions stay hidden until the user switches to
     ''' monoisotopic.
     ''' </summary>
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub TemplateMassCalc1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         'Sets default radio button to be average mass
         RdbAverageMass.Checked = True
@@ -23,7 +23,7 @@ Partial Public Class TemplateMassCalc1
     ''' Each click recalculates everything from the current sequence and settings and rewrites the
     ''' mass, all three m/z fields and the ion field.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnFindMass.Click
+    Private Sub btnFindMass_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnFindMass.Click
         Dim em As MassFormula
         Dim sc As SeqCarrier
         Dim mSulfer_Blnc As Integer

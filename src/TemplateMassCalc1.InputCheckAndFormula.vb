@@ -212,7 +212,7 @@ Partial Public Class TemplateMassCalc1
     End Sub
 
 
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFormula.Click
+    Private Sub btnFormula_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFormula.Click
 
         Dim intHcount As Integer = 0
         Dim intResCount As Integer = 0

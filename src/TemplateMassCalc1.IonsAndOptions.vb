@@ -412,7 +412,7 @@ Partial Public Class TemplateMassCalc1
     ''' checked at once. The exchange stops because setting Checked to its current value raises no
     ''' CheckedChanged event.
     ''' </summary>
-    Private Sub CheckBox1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ckbN15.CheckedChanged
+    Private Sub ckbN15_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ckbN15.CheckedChanged
         Me.chbRandK.Checked = False
 
         Call Me.ClearOutputText()
@@ -420,14 +420,14 @@ Partial Public Class TemplateMassCalc1
 
     End Sub
 
-    Private Sub CheckBox2_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ckbAlkCysteine.CheckedChanged
+    Private Sub ckbAlkCysteine_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ckbAlkCysteine.CheckedChanged
 
         Call Me.ClearOutputText()
         Me.btnFindMass.Focus()
 
     End Sub
 
-    Private Sub CheckBox3_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkPyroGlutamate.CheckedChanged
+    Private Sub chkPyroGlutamate_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkPyroGlutamate.CheckedChanged
 
         Call Me.ClearOutputText()
         Me.btnFindMass.Focus()
@@ -438,7 +438,7 @@ Partial Public Class TemplateMassCalc1
     ''' txbUserResidue is emptied in both states. txbAddMass is emptied only when the option is
     ''' turned off.
     ''' </summary>
-    Private Sub chbUser_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chbUserDefinedMass.CheckedChanged
+    Private Sub chbUserDefinedMass_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chbUserDefinedMass.CheckedChanged
         If Me.chbUserDefinedMass.Checked = True Then
             Me.lblMass2Add.Enabled = True
             Me.txbAddMass.Enabled = True
@@ -478,7 +478,7 @@ Partial Public Class TemplateMassCalc1
 
     End Sub
 
-    Private Sub TextBox1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txbSequence.TextChanged
+    Private Sub txbSequence_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txbSequence.TextChanged
 
         Call Me.ClearOutputText()
         ' Stamps the status bar with the time of the last sequence edit.
@@ -487,7 +487,7 @@ Partial Public Class TemplateMassCalc1
     End Sub
 
     'Monoisotopic
-    Private Sub RadioButton1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RdbMonoisotopicMass.CheckedChanged
+    Private Sub RdbMonoisotopicMass_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RdbMonoisotopicMass.CheckedChanged
 
         Call Me.ClearOutputText()
         Me.btnFindMass.Focus()
@@ -496,7 +496,7 @@ Partial Public Class TemplateMassCalc1
 
     'Average mass
 
-    Private Sub RadioButton3_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RdbAverageMass.CheckedChanged
+    Private Sub RdbAverageMass_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RdbAverageMass.CheckedChanged
         Call Me.ClearOutputText()
         Me.btnFindMass.Focus()
     End Sub
@@ -563,7 +563,7 @@ Partial Public Class TemplateMassCalc1
     ''' Enabling the glycan fills each count with "0" so the boxes always hold a number. Disabling
     ''' it empties the counts and unchecks all three N/S/T site buttons.
     ''' </summary>
-    Private Sub chkBox_Glycan_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkBox_Glycan_A.CheckedChanged
+    Private Sub chkBox_Glycan_A_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkBox_Glycan_A.CheckedChanged
 
         If Me.chkBox_Glycan_A.Checked = True Then
             Me.txb_Mannose_A.Enabled = True
@@ -628,7 +628,7 @@ Partial Public Class TemplateMassCalc1
     ''' <summary>
     ''' Mirrors the glycan A handler for the B set of boxes and site buttons.
     ''' </summary>
-    Private Sub chkBox_Glycan_2_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkBox_Glycan_B.CheckedChanged
+    Private Sub chkBox_Glycan_B_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkBox_Glycan_B.CheckedChanged
 
         If Me.chkBox_Glycan_B.Checked = True Then
             Me.txb_Mannose_B.Enabled = True
