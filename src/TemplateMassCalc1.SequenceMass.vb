@@ -34,7 +34,7 @@ Partial Public Class TemplateMassCalc1
                         MessageBox.Show("The pyroglutamate option should only be selected with Q or E as N-terminus", "Invalid pyroglutamate selection")
                         seq.txtSStext = ""
                         seq.intCysCount = 0
-                        sanitizeSequence = seq
+                        SanitizeSequence = seq
                         Exit Function
                     End If
                 End If
@@ -154,7 +154,7 @@ Partial Public Class TemplateMassCalc1
                     If Not chbUserDefinedMass.Checked Then
                         MessageBox.Show("Invalid residue code: " & chrResidue)
                         seq.txtSStext = ""
-                        sanitizeSequence = seq
+                        SanitizeSequence = seq
                         Exit Function
                     End If
 
@@ -173,7 +173,7 @@ Partial Public Class TemplateMassCalc1
                         MessageBox.Show("Invalid residue code: " & chrResidue)
                         seq.txtSStext = ""
                         seq.intCysCount = 0
-                        sanitizeSequence = seq
+                        SanitizeSequence = seq
                         Exit Function
                     End If
 
@@ -185,7 +185,7 @@ Partial Public Class TemplateMassCalc1
                         MessageBox.Show("Invalid residue code: " & chrResidue)
                         seq.txtSStext = ""
                         seq.intCysCount = 0
-                        sanitizeSequence = seq
+                        SanitizeSequence = seq
                         Exit Function
                     End If
 
@@ -196,27 +196,27 @@ Partial Public Class TemplateMassCalc1
                     If Not blnKeepCR Then
                         seq.txtSStext &= " "
                     End If
-                Case "&"c : seq.txtSStext = "" : seq.intCysCount = 0 : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & CStr(chrResidue), "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : sanitizeSequence = seq : Exit Function
-                Case "("c : seq.txtSStext = "" : seq.intCysCount = 0 : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & CStr(chrResidue), "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : sanitizeSequence = seq : Exit Function
-                Case ")"c : seq.txtSStext = "" : seq.intCysCount = 0 : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & CStr(chrResidue), "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : sanitizeSequence = seq : Exit Function
-                Case "<"c : seq.txtSStext = "" : seq.intCysCount = 0 : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & CStr(chrResidue), "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : sanitizeSequence = seq : Exit Function
-                Case "/"c : seq.txtSStext = "" : seq.intCysCount = 0 : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & CStr(chrResidue), "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : sanitizeSequence = seq : Exit Function
-                Case "`"c : seq.txtSStext = "" : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & CStr(chrResidue), "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : sanitizeSequence = seq : Exit Function
-                Case "}"c : seq.txtSStext = "" : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & CStr(chrResidue), "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : sanitizeSequence = seq : Exit Function
-                Case "|"c : seq.txtSStext = "" : seq.intCysCount = 0 : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & CStr(chrResidue), "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : sanitizeSequence = seq : Exit Function
-                Case "["c : seq.txtSStext = "" : seq.intCysCount = 0 : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & CStr(chrResidue), "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : sanitizeSequence = seq : Exit Function
-                Case "-"c : seq.txtSStext = "" : seq.intCysCount = 0 : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & CStr(chrResidue), "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : sanitizeSequence = seq : Exit Function
-                Case ","c : seq.txtSStext = "" : seq.intCysCount = 0 : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & CStr(chrResidue), "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : sanitizeSequence = seq : Exit Function
-                Case "."c : seq.txtSStext = "" : seq.intCysCount = 0 : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & CStr(chrResidue), "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : sanitizeSequence = seq : Exit Function
-                Case ":"c : seq.txtSStext = "" : seq.intCysCount = 0 : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & CStr(chrResidue), "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : sanitizeSequence = seq : Exit Function
-                Case ";"c : seq.txtSStext = "" : seq.intCysCount = 0 : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & CStr(chrResidue), "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : sanitizeSequence = seq : Exit Function
-                Case """"c : seq.txtSStext = "" : seq.intCysCount = 0 : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & CStr(chrResidue), "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : sanitizeSequence = seq : Exit Function
-                Case "_"c : seq.txtSStext = "" : seq.intCysCount = 0 : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & CStr(chrResidue), "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : sanitizeSequence = seq : Exit Function
-                Case "="c : seq.txtSStext = "" : seq.intCysCount = 0 : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & CStr(chrResidue), "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : sanitizeSequence = seq : Exit Function
+                Case "&"c : seq.txtSStext = "" : seq.intCysCount = 0 : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & CStr(chrResidue), "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : SanitizeSequence = seq : Exit Function
+                Case "("c : seq.txtSStext = "" : seq.intCysCount = 0 : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & CStr(chrResidue), "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : SanitizeSequence = seq : Exit Function
+                Case ")"c : seq.txtSStext = "" : seq.intCysCount = 0 : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & CStr(chrResidue), "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : SanitizeSequence = seq : Exit Function
+                Case "<"c : seq.txtSStext = "" : seq.intCysCount = 0 : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & CStr(chrResidue), "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : SanitizeSequence = seq : Exit Function
+                Case "/"c : seq.txtSStext = "" : seq.intCysCount = 0 : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & CStr(chrResidue), "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : SanitizeSequence = seq : Exit Function
+                Case "`"c : seq.txtSStext = "" : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & CStr(chrResidue), "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : SanitizeSequence = seq : Exit Function
+                Case "}"c : seq.txtSStext = "" : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & CStr(chrResidue), "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : SanitizeSequence = seq : Exit Function
+                Case "|"c : seq.txtSStext = "" : seq.intCysCount = 0 : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & CStr(chrResidue), "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : SanitizeSequence = seq : Exit Function
+                Case "["c : seq.txtSStext = "" : seq.intCysCount = 0 : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & CStr(chrResidue), "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : SanitizeSequence = seq : Exit Function
+                Case "-"c : seq.txtSStext = "" : seq.intCysCount = 0 : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & CStr(chrResidue), "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : SanitizeSequence = seq : Exit Function
+                Case ","c : seq.txtSStext = "" : seq.intCysCount = 0 : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & CStr(chrResidue), "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : SanitizeSequence = seq : Exit Function
+                Case "."c : seq.txtSStext = "" : seq.intCysCount = 0 : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & CStr(chrResidue), "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : SanitizeSequence = seq : Exit Function
+                Case ":"c : seq.txtSStext = "" : seq.intCysCount = 0 : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & CStr(chrResidue), "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : SanitizeSequence = seq : Exit Function
+                Case ";"c : seq.txtSStext = "" : seq.intCysCount = 0 : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & CStr(chrResidue), "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : SanitizeSequence = seq : Exit Function
+                Case """"c : seq.txtSStext = "" : seq.intCysCount = 0 : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & CStr(chrResidue), "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : SanitizeSequence = seq : Exit Function
+                Case "_"c : seq.txtSStext = "" : seq.intCysCount = 0 : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & CStr(chrResidue), "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : SanitizeSequence = seq : Exit Function
+                Case "="c : seq.txtSStext = "" : seq.intCysCount = 0 : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & CStr(chrResidue), "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : SanitizeSequence = seq : Exit Function
             End Select
         Next i
 
-        sanitizeSequence = seq
+        SanitizeSequence = seq
 
     End Function
 
@@ -243,9 +243,9 @@ Partial Public Class TemplateMassCalc1
         Dim i As Integer = 0
 
         Dim residueFormula As NumberOfElements
-        Dim intSe78 As Double = 0.0
-        Dim intSe80 As Double = 0.0
-        Dim intP As Double = 0.0
+        Dim Se78_mass As Double = 0.0
+        Dim Se80_mass As Double = 0.0
+        Dim P_mass As Double = 0.0
 
         For i = 0 To Len(txtSeq) - 1
             chrResidue = UCase(txtSeq.Chars(i))
@@ -285,9 +285,9 @@ Partial Public Class TemplateMassCalc1
                 S_mass = 32.065
                 Se_mass = 78.96
                 ' In average mode all three selenium counts are weighted by the same 78.96.
-                intSe78 = Se_mass
-                intSe80 = Se_mass
-                intP = 30.973762
+                Se78_mass = Se_mass
+                Se80_mass = Se_mass
+                P_mass = 30.973762
             End If
 
             If rdb_biological_element.Checked Then
@@ -296,9 +296,9 @@ Partial Public Class TemplateMassCalc1
                 O_mass = 15.99937
                 S_mass = 32.0639
                 Se_mass = 78.96
-                intSe78 = Se_mass
-                intSe80 = Se_mass
-                intP = 30.973762
+                Se78_mass = Se_mass
+                Se80_mass = Se_mass
+                P_mass = 30.973762
             End If
 
             ' With N-15 checked, every nitrogen in both modes is weighted at 15.0001088984, the
@@ -325,11 +325,11 @@ Partial Public Class TemplateMassCalc1
             H_mass = 1.0078250321
             O_mass = 15.9949146221
             S_mass = 31.972071
-            intSe80 = 79.9165213
-            intSe78 = 77.9173091
+            Se80_mass = 79.9165213
+            Se78_mass = 77.9173091
             ' In monoisotopic mode the plain selenium count uses the 80 mass.
-            Se_mass = intSe80
-            intP = 30.97376163
+            Se_mass = Se80_mass
+            P_mass = 30.97376163
             If ckbN15.Checked = False Then
                 N_mass = 14.0030740052
             Else
@@ -380,7 +380,7 @@ Partial Public Class TemplateMassCalc1
         ' and the fixed ethyl mass. Counts from every step above must already be in place before
         ' this line.
         mass.Mass = C_mass * mass.intCarbon + H_mass * mass.intHydrogen + N_mass * mass.intNitrogen + O_mass * mass.intOxygen + S_mass * mass.intSulfur + Se_mass * mass.intSelenium + _
-        intSe78 * mass.intSelenium78 + intSe80 * mass.intSelenium80 + C13_mass * mass.intRKcarbon + N15_mass * mass.intRKnitrogen + intP * mass.intPhosphorus + addmass + Smod
+        Se78_mass * mass.intSelenium78 + Se80_mass * mass.intSelenium80 + C13_mass * mass.intRKcarbon + N15_mass * mass.intRKnitrogen + P_mass * mass.intPhosphorus + addmass + Smod
 
 
         GetMass = mass
