@@ -22,19 +22,19 @@ Partial Public Class TemplateMassCalc1
         Dim dblMhb As Double = 0
         Dim dblMh2b As Double = 0
         Dim dblMh3b As Double = 0
-        Dim clas2 As MassFormula
+        Dim udtBFragment As MassFormula
 
-        Dim dblMhb1 As Double = 0
-        Dim dblMh2b1 As Double = 0
-        Dim dblMh3b1 As Double = 0
+        Dim dblMhc As Double = 0
+        Dim dblMh2c As Double = 0
+        Dim dblMh3c As Double = 0
 
         Dim dblMhby As Double = 0
         Dim dblMh2by As Double = 0
-        Dim clas4 As MassFormula
+        Dim udtYFragment As MassFormula
 
         Dim dblMhy As Double = 0
-        Dim dblMh2y1 As Double = 0
-        Dim dblMh3y1 As Double = 0
+        Dim dblMh2y As Double = 0
+        Dim dblMh3y As Double = 0
         Dim dblMhzprime As Double = 0
         Dim dblMhczprime As Double = 0
         Dim intI As Integer
@@ -51,7 +51,7 @@ Partial Public Class TemplateMassCalc1
 
         Dim dblMassO As Double = 15.9949146221#
 
-        Dim dblAcetyl As Double = 0
+        Dim dblDiethyl As Double = 0
         Dim dblAc As Double = 0
 
         'Ion string elements
@@ -100,40 +100,40 @@ Partial Public Class TemplateMassCalc1
             strInter2 = Strings.Left(Strings.Right(txtIonSeq, Len(txtIonSeq) - intI + 1), 1)
 
             'calc b ion mass
-            clas2 = GetMass(strChar)
+            udtBFragment = GetMass(strChar)
 
             ' Removing one water turns the GetMass value into the b-ion neutral mass. The y values
             ' below use GetMass unchanged, so they keep that water.
-            clas2.Mass = clas2.Mass - dblMassH2O 'this is for the b ion calc
+            udtBFragment.Mass = udtBFragment.Mass - dblMassH2O 'this is for the b ion calc
 
-            dblMhb = (clas2.Mass + conProtonMass) / 1
-            dblMh2b = (clas2.Mass + 2 * conProtonMass) / 2
-            dblMh3b = (clas2.Mass + 3 * conProtonMass) / 3
+            dblMhb = (udtBFragment.Mass + conProtonMass) / 1
+            dblMh2b = (udtBFragment.Mass + 2 * conProtonMass) / 2
+            dblMh3b = (udtBFragment.Mass + 3 * conProtonMass) / 3
 
-            'Add acetyl
+            'Add diethyl
             If Me.chkbxNtermEthyl.Checked = True Then
                 If Me.rdbC12diethyl.Checked = True Then
                     ' 4 × 12 + 8 × 1.0078250321 = 56.0626002568. The 13C form below gives 4 ×
                     ' 13.0033548378 + 8.0626002568 = 60.0760196080.
-                    dblAcetyl = 4 * dblMassC12 + 8 * dblMassH
+                    dblDiethyl = 4 * dblMassC12 + 8 * dblMassH
                 Else
-                    dblAcetyl = 4 * dblMassC13 + 8 * dblMassH
+                    dblDiethyl = 4 * dblMassC13 + 8 * dblMassH
                 End If
             Else
-                dblAcetyl = 0.0#
+                dblDiethyl = 0.0#
             End If
 
             If Me.Chb_Acetylation.Checked = False Then
 
-                clas4 = GetMass(strInter1)
+                udtYFragment = GetMass(strInter1)
                 ' The diethyl mass is taken off the y series only, so the modification stays on
                 ' the N-terminal fragments.
-                clas4.Mass = clas4.Mass - dblAcetyl
+                udtYFragment.Mass = udtYFragment.Mass - dblDiethyl
 
                 '4 lines of output y
-                dblMhy = (clas4.Mass + conProtonMass) / 1
-                dblMh2y1 = (clas4.Mass + 2 * conProtonMass) / 2
-                dblMh3y1 = (clas4.Mass + 3 * conProtonMass) / 3
+                dblMhy = (udtYFragment.Mass + conProtonMass) / 1
+                dblMh2y = (udtYFragment.Mass + 2 * conProtonMass) / 2
+                dblMh3y = (udtYFragment.Mass + 3 * conProtonMass) / 3
 
             Else
 
@@ -143,13 +143,13 @@ Partial Public Class TemplateMassCalc1
                 'adjust for amino group on y only series
 
 
-                clas4 = GetMass(strInter1)
-                clas4.Mass = clas4.Mass - (dblAc + dblAcetyl)
+                udtYFragment = GetMass(strInter1)
+                udtYFragment.Mass = udtYFragment.Mass - (dblAc + dblDiethyl)
 
                 '4 lines of output y
-                dblMhy = (clas4.Mass + conProtonMass) / 1
-                dblMh2y1 = (clas4.Mass + 2 * conProtonMass) / 2
-                dblMh3y1 = (clas4.Mass + 3 * conProtonMass) / 3
+                dblMhy = (udtYFragment.Mass + conProtonMass) / 1
+                dblMh2y = (udtYFragment.Mass + 2 * conProtonMass) / 2
+                dblMh3y = (udtYFragment.Mass + 3 * conProtonMass) / 3
 
             End If
 
@@ -170,9 +170,9 @@ Partial Public Class TemplateMassCalc1
             ' The c ion is the b ion plus NH3. The constant 3.0234750963 is exactly 3 ×
             ' 1.0078250321, so with 14N the added mass is 14.0030740052 + 3.0234750963 =
             ' 17.0265491015.
-            dblMhb1 = (clas2.Mass + dblElemN + 3.0234750963# + conProtonMass) / 1
-            dblMh2b1 = (clas2.Mass + dblElemN + 3.0234750963# + 2 * conProtonMass) / 2
-            dblMh3b1 = (clas2.Mass + dblElemN + 3.0234750963# + 3 * conProtonMass) / 3
+            dblMhc = (udtBFragment.Mass + dblElemN + 3.0234750963# + conProtonMass) / 1
+            dblMh2c = (udtBFragment.Mass + dblElemN + 3.0234750963# + 2 * conProtonMass) / 2
+            dblMh3c = (udtBFragment.Mass + dblElemN + 3.0234750963# + 3 * conProtonMass) / 3
 
             ' Puts dblElemN back to the global 14N/15N choice before the z calculation, because
             ' the block above may have switched it for the c ion.
@@ -192,10 +192,10 @@ Partial Public Class TemplateMassCalc1
             End If
 
             'mhy -NH3 ion mass
-            dblMhzprime = (clas4.Mass - dblElemN - 2 * dblMassH + 0 * conProtonMass) / 1
+            dblMhzprime = (udtYFragment.Mass - dblElemN - 2 * dblMassH + 0 * conProtonMass) / 1
 
             'mhy -NH3 ion mass plus one
-            dblMhczprime = (clas4.Mass - dblElemN - 2 * dblMassH + conProtonMass * 1) / 1
+            dblMhczprime = (udtYFragment.Mass - dblElemN - 2 * dblMassH + conProtonMass * 1) / 1
 
             ' Adds a leading space to positions 1 to 9 so they line up with two-digit positions.
             If intI < 10 Then
@@ -230,12 +230,12 @@ Partial Public Class TemplateMassCalc1
                 If strInter2 <> "P" Then
                     strIonResults = strIonResults & vbTab & strChar & GetSpaces(intI, _
                     Len(txtIonSeq)) & vbTab & strIonSeq2 & (Len(txtIonSeq) - intI + 1) & _
-                        vbTab & GetNumber(dblMhy) & vbTab & GetNumber(dblMh2y1) & vbTab & GetNumber(dblMh3y1) & vbTab & _
+                        vbTab & GetNumber(dblMhy) & vbTab & GetNumber(dblMh2y) & vbTab & GetNumber(dblMh3y) & vbTab & _
                         GetNumber(dblMhzprime) & vbTab & GetNumber(dblMhczprime) & vbTab & strInter1 & vbCrLf
                 Else
                     strIonResults = strIonResults & vbTab & strChar & GetSpaces(intI, _
                     Len(txtIonSeq)) & vbTab & strIonSeq2 & Len(txtIonSeq) - intI + 1 & _
-                        vbTab & GetNumber(dblMhy) & vbTab & GetNumber(dblMh2y1) & vbTab & GetNumber(dblMh3y1) & vbTab & _
+                        vbTab & GetNumber(dblMhy) & vbTab & GetNumber(dblMh2y) & vbTab & GetNumber(dblMh3y) & vbTab & _
                         "  -----  " & vbTab & "  -----  " & vbTab & _
                         strInter1 & vbCrLf
                 End If
@@ -245,7 +245,7 @@ Partial Public Class TemplateMassCalc1
                 ' The c value is dashed when the residue after the b prefix is proline.
                 If strInterChar <> "P" Then
                     strIonResults = strIonResults & strIonSeq1 & intI & vbTab & GetNumber(dblMhb) & vbTab & _
-                    GetNumber(dblMh2b) & vbTab & GetNumber(dblMh3b) & vbTab & GetNumber(dblMhb1)
+                    GetNumber(dblMh2b) & vbTab & GetNumber(dblMh3b) & vbTab & GetNumber(dblMhc)
 
                 Else
 
@@ -257,13 +257,13 @@ Partial Public Class TemplateMassCalc1
                 If strInter2 <> "P" Then
                     strIonResults = strIonResults & vbTab & strChar & GetSpaces(intI, _
                     Len(txtIonSeq)) & vbTab & strIonSeq2 & (Len(txtIonSeq) - intI + 1) & _
-                    vbTab & GetNumber(dblMhy) & vbTab & GetNumber(dblMh2y1) & vbTab & GetNumber(dblMh3y1) & vbTab & _
+                    vbTab & GetNumber(dblMhy) & vbTab & GetNumber(dblMh2y) & vbTab & GetNumber(dblMh3y) & vbTab & _
                         GetNumber(dblMhzprime) & vbTab & GetNumber(dblMhczprime) & vbTab & _
                         strInter1 & vbCrLf
                 Else
                     strIonResults = strIonResults & vbTab & strChar & GetSpaces(intI, _
                     Len(txtIonSeq)) & vbTab & strIonSeq2 & (Len(txtIonSeq) - intI + 1) & _
-                    vbTab & GetNumber(dblMhy) & vbTab & GetNumber(dblMh2y1) & vbTab & GetNumber(dblMh3y1) & vbTab & _
+                    vbTab & GetNumber(dblMhy) & vbTab & GetNumber(dblMh2y) & vbTab & GetNumber(dblMh3y) & vbTab & _
                        "  -----  " & vbTab & "  -----  " & vbTab & strInter1 & vbCrLf
                 End If
 
