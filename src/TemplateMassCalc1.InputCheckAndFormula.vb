@@ -234,7 +234,7 @@ Partial Public Class TemplateMassCalc1
         ' This unchecks the glycan, pyroglutamate, user-mass, sulfur and N-terminal ethyl options
         ' before validation. In this handler, InputFieldErrorCheck therefore only tests the
         ' sequence and the cysteine alkylation box, which is left as the user set it.
-        InitialFormulaConditionsFormula()
+        InitialConditionsFormula()
         If RdbAverageMass.Checked = True Then
             ' The message box blocks until it is dismissed, so the formulas are built only after
             ' the user acknowledges average mode.
@@ -369,7 +369,7 @@ Partial Public Class TemplateMassCalc1
     ''' disables their input boxes and labels, shows txbAlert and empties the output. ckbAlkCysteine
     ''' and the mass-type radio buttons are left unchanged.
     ''' </summary>
-    Private Sub InitialFormulaConditionsFormula()
+    Private Sub InitialConditionsFormula()
         txbIons.Enabled = True
         chkBox_Glycan_A.Enabled = False
         chkBox_Glycan_B.Enabled = False
