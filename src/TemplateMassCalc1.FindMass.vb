@@ -26,10 +26,6 @@ Partial Public Class TemplateMassCalc1
     Private Sub btnFindMass_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnFindMass.Click
         Dim em As MassFormula
         Dim sc As SeqCarrier
-        Dim mSulfer_Blnc As Integer
-
-        'Zero out sulfer balance 
-        mSulfer_Blnc = 0
 
         'Sets intial conditions when start button is pressed
         InitialConditionsMass()

@@ -214,16 +214,11 @@ Partial Public Class TemplateMassCalc1
 
     Private Sub btnFormula_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFormula.Click
 
-        Dim intHcount As Integer = 0
         Dim intResCount As Integer = 0
         Dim intResSeqCount As Integer = 0
-        Dim dblTotalMass As Double = 0
         Dim intSpaceCounter As Integer = 0
         Dim intCounter As Integer
         Dim strIntRes() As String
-        Dim intResPosition() As Integer
-        Dim dblIntResMass() As Double
-        Dim arrstrIntRes() As String
         Dim arrstrSeq() As String
         Dim udt_Mass As New MassFormula
 
@@ -265,16 +260,12 @@ Partial Public Class TemplateMassCalc1
 
         ' One segment per space plus one. Two adjacent spaces leave an empty segment between them,
         ' which is still passed to GetMass and printed. Example: "AC  DE" gives "AC", "" and "DE".
-        ReDim intResPosition(intSpaceCounter + 1)
-        ReDim dblIntResMass(intSpaceCounter + 1)
         ReDim arrstrSeq(intSpaceCounter + 1)
-        ReDim arrstrIntRes(intSpaceCounter + 1)
 
         For intResCount = 0 To Len(Trim(SeqInfo.txtSStext)) - 1
             If Not strIntRes(intResCount) = " " Then
                 arrstrSeq(intResSeqCount) = arrstrSeq(intResSeqCount) & strIntRes(intResCount)
             Else
-                intResPosition(intResSeqCount) = intResSeqCount
                 intResSeqCount = intResSeqCount + 1
             End If
         Next

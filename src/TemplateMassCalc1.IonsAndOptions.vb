@@ -17,19 +17,13 @@ Partial Public Class TemplateMassCalc1
     ''' </summary>
     Private Function GetIons(ByVal txtIonSeq As String) As String
 
-        Dim z As SeqCarrier
-
         Dim dblMhb As Double = 0
         Dim dblMh2b As Double = 0
         Dim dblMh3b As Double = 0
         Dim udtBFragment As MassFormula
 
         Dim dblMhc As Double = 0
-        Dim dblMh2c As Double = 0
-        Dim dblMh3c As Double = 0
 
-        Dim dblMhby As Double = 0
-        Dim dblMh2by As Double = 0
         Dim udtYFragment As MassFormula
 
         Dim dblMhy As Double = 0
@@ -63,10 +57,6 @@ Partial Public Class TemplateMassCalc1
         Dim strInter1 As String = ""
         Dim strInter2 As String = ""
 
-        ' Row 1 pads its empty b seq cell to the length of this text plus three, so clearing it
-        ' here makes that cell three spaces wide.
-        z.txtSStext = ""
-
         'Define amino group elements for c series
 
         If Me.ckbN15.Checked = False Then
@@ -81,7 +71,7 @@ Partial Public Class TemplateMassCalc1
         ' "b seq" is five characters, so GetSpaces(5, Len) pads the header cell to Len + 3, the
         ' same width as each row's prefix plus padding.
         strIonResults = "b-ion" & vbTab & "  b(1+)   " & vbTab & "  b(2+)   " & vbTab & "  b(3+)   " & vbTab & "  c(1+)   " & _
-                             vbTab & "b seq" & GetSpaces((5), Len(txtIonSeq)) & vbTab & "y-ion" & _
+                             vbTab & "b seq" & GetSpaces(5, Len(txtIonSeq)) & vbTab & "y-ion" & _
                              vbTab & "  y(1+)   " & _
                              vbTab & "  y(2+)   " & vbTab & "  y(3+)   " & vbTab & _
                              "  z-CID " & vbTab & "  z-ETD " & vbTab & "y seq   " & vbCrLf
@@ -171,8 +161,6 @@ Partial Public Class TemplateMassCalc1
             ' 1.0078250321, so with 14N the added mass is 14.0030740052 + 3.0234750963 =
             ' 17.0265491015.
             dblMhc = (udtBFragment.Mass + dblElemN + 3.0234750963# + conProtonMass) / 1
-            dblMh2c = (udtBFragment.Mass + dblElemN + 3.0234750963# + 2 * conProtonMass) / 2
-            dblMh3c = (udtBFragment.Mass + dblElemN + 3.0234750963# + 3 * conProtonMass) / 3
 
             ' Puts dblElemN back to the global 14N/15N choice before the z calculation, because
             ' the block above may have switched it for the c ion.
@@ -217,7 +205,7 @@ Partial Public Class TemplateMassCalc1
             If intI = 1 Then
 
                 strIonResults = strIonResults & strIonSeq1 & intI & vbTab & "  -----  " & vbTab & "  -----  " & vbTab & "  -----  " & vbTab & "  -----  " & vbTab & _
-                                GetSpaces(Len(z.txtSStext)) & vbTab & strIonSeq2 & Len(txtIonSeq) & vbTab & "  -----  " & vbTab & "  -----  " & vbTab & _
+                                GetSpaces(0) & vbTab & strIonSeq2 & Len(txtIonSeq) & vbTab & "  -----  " & vbTab & "  -----  " & vbTab & _
                                 "  -----  " & vbTab & "  -----  " & vbTab & "  -----  " & vbCrLf
 
             ElseIf intI = Len(txtIonSeq) Then
