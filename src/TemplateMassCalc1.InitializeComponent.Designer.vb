@@ -1,5 +1,3 @@
-Imports System.ComponentModel
-
 Partial Class TemplateMassCalc1
     Inherits System.Windows.Forms.Form
 

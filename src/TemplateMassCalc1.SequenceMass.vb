@@ -196,23 +196,23 @@ Partial Public Class TemplateMassCalc1
                     If Not blnKeepCR Then
                         seq.txtSStext &= " "
                     End If
-                Case "&"c : seq.txtSStext = "" : seq.intCysCount = 0 : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & CStr(chrResidue), "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : SanitizeSequence = seq : Exit Function
-                Case "("c : seq.txtSStext = "" : seq.intCysCount = 0 : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & CStr(chrResidue), "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : SanitizeSequence = seq : Exit Function
-                Case ")"c : seq.txtSStext = "" : seq.intCysCount = 0 : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & CStr(chrResidue), "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : SanitizeSequence = seq : Exit Function
-                Case "<"c : seq.txtSStext = "" : seq.intCysCount = 0 : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & CStr(chrResidue), "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : SanitizeSequence = seq : Exit Function
-                Case "/"c : seq.txtSStext = "" : seq.intCysCount = 0 : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & CStr(chrResidue), "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : SanitizeSequence = seq : Exit Function
-                Case "`"c : seq.txtSStext = "" : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & CStr(chrResidue), "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : SanitizeSequence = seq : Exit Function
-                Case "}"c : seq.txtSStext = "" : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & CStr(chrResidue), "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : SanitizeSequence = seq : Exit Function
-                Case "|"c : seq.txtSStext = "" : seq.intCysCount = 0 : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & CStr(chrResidue), "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : SanitizeSequence = seq : Exit Function
-                Case "["c : seq.txtSStext = "" : seq.intCysCount = 0 : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & CStr(chrResidue), "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : SanitizeSequence = seq : Exit Function
-                Case "-"c : seq.txtSStext = "" : seq.intCysCount = 0 : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & CStr(chrResidue), "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : SanitizeSequence = seq : Exit Function
-                Case ","c : seq.txtSStext = "" : seq.intCysCount = 0 : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & CStr(chrResidue), "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : SanitizeSequence = seq : Exit Function
-                Case "."c : seq.txtSStext = "" : seq.intCysCount = 0 : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & CStr(chrResidue), "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : SanitizeSequence = seq : Exit Function
-                Case ":"c : seq.txtSStext = "" : seq.intCysCount = 0 : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & CStr(chrResidue), "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : SanitizeSequence = seq : Exit Function
-                Case ";"c : seq.txtSStext = "" : seq.intCysCount = 0 : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & CStr(chrResidue), "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : SanitizeSequence = seq : Exit Function
-                Case """"c : seq.txtSStext = "" : seq.intCysCount = 0 : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & CStr(chrResidue), "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : SanitizeSequence = seq : Exit Function
-                Case "_"c : seq.txtSStext = "" : seq.intCysCount = 0 : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & CStr(chrResidue), "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : SanitizeSequence = seq : Exit Function
-                Case "="c : seq.txtSStext = "" : seq.intCysCount = 0 : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & CStr(chrResidue), "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : SanitizeSequence = seq : Exit Function
+                Case "&"c : seq.txtSStext = "" : seq.intCysCount = 0 : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & chrResidue, "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : SanitizeSequence = seq : Exit Function
+                Case "("c : seq.txtSStext = "" : seq.intCysCount = 0 : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & chrResidue, "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : SanitizeSequence = seq : Exit Function
+                Case ")"c : seq.txtSStext = "" : seq.intCysCount = 0 : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & chrResidue, "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : SanitizeSequence = seq : Exit Function
+                Case "<"c : seq.txtSStext = "" : seq.intCysCount = 0 : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & chrResidue, "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : SanitizeSequence = seq : Exit Function
+                Case "/"c : seq.txtSStext = "" : seq.intCysCount = 0 : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & chrResidue, "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : SanitizeSequence = seq : Exit Function
+                Case "`"c : seq.txtSStext = "" : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & chrResidue, "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : SanitizeSequence = seq : Exit Function
+                Case "}"c : seq.txtSStext = "" : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & chrResidue, "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : SanitizeSequence = seq : Exit Function
+                Case "|"c : seq.txtSStext = "" : seq.intCysCount = 0 : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & chrResidue, "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : SanitizeSequence = seq : Exit Function
+                Case "["c : seq.txtSStext = "" : seq.intCysCount = 0 : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & chrResidue, "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : SanitizeSequence = seq : Exit Function
+                Case "-"c : seq.txtSStext = "" : seq.intCysCount = 0 : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & chrResidue, "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : SanitizeSequence = seq : Exit Function
+                Case ","c : seq.txtSStext = "" : seq.intCysCount = 0 : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & chrResidue, "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : SanitizeSequence = seq : Exit Function
+                Case "."c : seq.txtSStext = "" : seq.intCysCount = 0 : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & chrResidue, "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : SanitizeSequence = seq : Exit Function
+                Case ":"c : seq.txtSStext = "" : seq.intCysCount = 0 : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & chrResidue, "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : SanitizeSequence = seq : Exit Function
+                Case ";"c : seq.txtSStext = "" : seq.intCysCount = 0 : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & chrResidue, "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : SanitizeSequence = seq : Exit Function
+                Case """"c : seq.txtSStext = "" : seq.intCysCount = 0 : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & chrResidue, "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : SanitizeSequence = seq : Exit Function
+                Case "_"c : seq.txtSStext = "" : seq.intCysCount = 0 : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & chrResidue, "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : SanitizeSequence = seq : Exit Function
+                Case "="c : seq.txtSStext = "" : seq.intCysCount = 0 : MessageBox.Show("Check for invalid residue code in sequence:   " & vbCrLf & vbTab & vbTab & chrResidue, "Error:  Unknown residue code.", MessageBoxButtons.OK, MessageBoxIcon.Error) : SanitizeSequence = seq : Exit Function
             End Select
         Next i
 
@@ -314,7 +314,7 @@ Partial Public Class TemplateMassCalc1
                 End If
 
             Else
-                N_mass = 15.0001088984
+                N_mass = N15_mass
             End If
         Else 'assume mono isotopic 
             ' Any state other than average is treated as monoisotopic, and the radio button is
@@ -333,7 +333,7 @@ Partial Public Class TemplateMassCalc1
             If ckbN15.Checked = False Then
                 N_mass = 14.0030740052
             Else
-                N_mass = 15.0001088984
+                N_mass = N15_mass
             End If
 
         End If
